@@ -567,7 +567,7 @@ Public Class MainScreen
             ' Files-tab items are list items read through late binding. Directories-tab items are
             ' FileInfo objects. In both cases the result is joined to currentDirectoryPath, so it
             ' must be a bare file name.
-            If Tabs.SelectedIndex = 0 Then oOldFileName = CStr(CObj(oFilesList(CInt(i))).Text) Else oOldFileName = oFilesList(CInt(i)).ToString()
+            If Tabs.SelectedIndex = 0 Then oOldFileName = CStr(CObj(oFilesList(CInt(i))).Text) Else oOldFileName = oFilesList(CInt(i)).Name
             SetControlPropertyValue(CurrentOperation, "Text", "Working On: " + currentDirectoryPath + oOldFileName)
             SetControlPropertyValue(CurrentOperation, "Refresh", True)
             oNewFileName = oOldFileName

@@ -138,14 +138,26 @@ Namespace EntrySet.Controls
     End Class
 
     ''' <summary>
-    ''' The worker thread sets Value and Maximum directly; the set is passed on to the bar's own
-    ''' thread.
+    ''' The worker thread shows the bar before it has a window. Showing it there would make its
+    ''' window on the worker thread, and a later Invoke on the bar would wait for that thread
+    ''' forever, so the call is passed on to the bar's own thread.
     ''' </summary>
     Public Class SystemProgressBar
         Inherits ProgressBar
 
+        Private ReadOnly oOwnThread As Threading.Thread = Threading.Thread.CurrentThread
+
         Public Sub New()
             SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
+
+        Protected Overrides Sub SetVisibleCore(ByVal value As Boolean)
+            If Threading.Thread.CurrentThread Is oOwnThread Then
+                MyBase.SetVisibleCore(value)
+            Else
+                Dim oHost As Control = If(IsHandleCreated, Me, Parent)
+                oHost.Invoke(New Action(Of Boolean)(AddressOf SetVisibleCore), value)
+            End If
         End Sub
     End Class
 
