@@ -186,11 +186,7 @@ Namespace EntrySet.Lists
 
         Public Shadows ReadOnly Property CheckedItems As MultiListItem()
             Get
-                Dim oChecked As New ArrayList
-                For Each oItem As MultiListItem In Items
-                    If oItem.Checked Then oChecked.Add(oItem)
-                Next
-                Return CType(oChecked.ToArray(GetType(MultiListItem)), MultiListItem())
+                Return MyBase.CheckedItems.Cast(Of MultiListItem)().ToArray()
             End Get
         End Property
 

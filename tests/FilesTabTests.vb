@@ -1,10 +1,6 @@
 Imports PureComponents.EntrySet.Lists
 
 Public Class FilesTabTests
-    Private Shared Function Children(ByVal node As Node) As String()
-        Return node.Nodes.Cast(Of Node).Select(Function(n) n.Text).ToArray()
-    End Function
-
     Private Shared Function DiskPath(ByVal folder As String) As String
         Return folder.TrimEnd("/"c).Replace("/", "\")
     End Function
@@ -28,11 +24,11 @@ Public Class FilesTabTests
     <Fact>
     Sub TheDriveLoadsItsFoldersAndGivesTheRootPath()
         Using screen As MainScreen = NewShownScreen()
-            Dim drive As Node = screen.DirectoriesTreeList.Nodes.Cast(Of Node).First(Function(n) n.Text = "/")
-            Assert.Equal({"*"}, Children(drive))
-            drive.Expand()
-            Assert.Contains("tmp", Children(drive))
-            screen.DirectoriesTreeList.SelectedNode = drive
+            Dim driveNode As Node = Drive(screen.DirectoriesTreeList)
+            Assert.Equal({"*"}, Children(driveNode))
+            driveNode.Expand()
+            Assert.Contains("tmp", Children(driveNode))
+            screen.DirectoriesTreeList.SelectedNode = driveNode
             Assert.Equal("", screen.lblSelectedPath.Text)
         End Using
     End Sub
@@ -96,8 +92,8 @@ Public Class FilesTabTests
         Using screen As MainScreen = NewShownScreen()
             Browse(screen.DirectoriesTreeList, folder)
             ClickLink(screen.btnRefresh)
-            Dim drive As Node = screen.DirectoriesTreeList.Nodes.Cast(Of Node).First(Function(n) n.Text = "/")
-            Assert.Equal({"*"}, Children(drive))
+            Dim driveNode As Node = Drive(screen.DirectoriesTreeList)
+            Assert.Equal({"*"}, Children(driveNode))
             Assert.Equal("-", screen.lblSelectedPath.Text)
             Assert.Empty(Listed(screen))
         End Using

@@ -35,7 +35,7 @@ Module Harness
     ''' Expands the tree from the drive "/" down to the folder and selects it.
     ''' </summary>
     Function Browse(ByVal tree As TreeView, ByVal folder As String) As Node
-        Dim node As Node = tree.Nodes.Cast(Of Node).First(Function(n) n.Text = "/")
+        Dim node As Node = Drive(tree)
         node.Expand()
         For Each part As String In folder.Split({"/"c}, StringSplitOptions.RemoveEmptyEntries)
             node = node.Nodes.Cast(Of Node).First(Function(n) n.Text = part)
@@ -44,6 +44,14 @@ Module Harness
         tree.SelectedNode = node
         Application.DoEvents()
         Return node
+    End Function
+
+    Function Drive(ByVal tree As TreeView) As Node
+        Return tree.Nodes.Cast(Of Node).First(Function(n) n.Text = "/")
+    End Function
+
+    Function Children(ByVal node As Node) As String()
+        Return node.Nodes.Cast(Of Node).Select(Function(n) n.Text).ToArray()
     End Function
 
     Function Listed(ByVal screen As MainScreen) As String()

@@ -156,7 +156,7 @@ Public Class StartOperationTests
             Assert.Equal({"1.txt"}, FilesIn(Path.Combine(folder, "1")))
             Assert.Equal({"2.jpg", "3.jpg"}, FilesIn(Path.Combine(folder, "2")))
             screen.btnCancel.PerformClick()
-            Assert.Equal({"1", "2"}, screen.DirectoriesList.SelectedNode.Nodes.Cast(Of Node).Select(Function(n) n.Text).ToArray())
+            Assert.Equal({"1", "2"}, Children(screen.DirectoriesList.SelectedNode))
         End Using
     End Sub
 
