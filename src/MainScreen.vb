@@ -363,13 +363,16 @@ Public Class MainScreen
     Delegate Sub SetControlValueCallback(ByVal oControl As Control, ByVal propName As String, ByVal propValue As Object)
 
     Private Sub SetControlPropertyValue(ByVal oControl As Control, ByVal propName As String, ByVal propValue As Object)
-        On Error Resume Next
         ' The worker thread calls this, so the set is marshalled to the UI thread by invoking this
         ' same method there.
         If oControl.InvokeRequired Then
             Dim d As New SetControlValueCallback(AddressOf SetControlPropertyValue)
             oControl.Invoke(d, New Object() {oControl, propName, propValue})
         Else
+            ' Errors are ignored only where the property is set. While the worker waits in Invoke
+            ' above, Cancel aborts it, and under Mono an error handler there would swallow the
+            ' abort and let the run go on.
+            On Error Resume Next
             Dim t As Type = oControl.GetType()
             Dim props As PropertyInfo() = t.GetProperties()
             For Each p As PropertyInfo In props

@@ -93,6 +93,15 @@ Module Harness
         Assert.True(condition(), "timed out")
     End Sub
 
+    ''' <summary>
+    ''' Runs the message loop for the time given.
+    ''' </summary>
+    Sub Pump(ByVal milliseconds As Integer)
+        Dim endTime As Date = Date.Now.AddMilliseconds(milliseconds)
+        RunUntil(Sub()
+                 End Sub, Function() Date.Now >= endTime)
+    End Sub
+
     Sub CloseDialogs(ByVal answer As DialogResult, ByVal waiter As Form)
         For Each form As Form In Application.OpenForms.Cast(Of Form).ToArray()
             If form.Modal AndAlso form.Visible AndAlso form IsNot waiter Then

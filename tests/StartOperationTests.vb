@@ -189,16 +189,20 @@ Public Class StartOperationTests
             Raise(screen.btnStart, "OnClick", EventArgs.Empty)
             screen.btnPause.PerformClick()
             Assert.Equal("Paused", screen.ProgressTitle.Text)
-            RunUntil(Sub() Threading.Thread.Sleep(200), Function() True)
+            Pump(200)
             Dim done As Integer = screen.FilesProgressBar.Value
-            RunUntil(Sub() Threading.Thread.Sleep(200), Function() True)
+            Pump(200)
             Assert.Equal(done, screen.FilesProgressBar.Value)
             Assert.True(done < 300)
             screen.btnPause.PerformClick()
             Assert.Equal("Working ...", screen.ProgressTitle.Text)
             RunUntil(Sub() screen.btnCancel.PerformClick(), Function() screen.btnCancel.Text = "Close")
             Assert.StartsWith("Canceled by user", screen.CurrentOperation.Text)
-            Assert.True(FilesIn(folder).Count(Function(f) f.StartsWith("f")) > 0)
+            Pump(200)
+            Dim left As Integer = FilesIn(folder).Count(Function(f) f.StartsWith("f"))
+            Pump(200)
+            Assert.True(left > 0)
+            Assert.Equal(left, FilesIn(folder).Count(Function(f) f.StartsWith("f")))
         End Using
     End Sub
 
