@@ -302,6 +302,9 @@ Public Class MainScreen
             Catch ex As Exception
                 StartProcess = Nothing
             End Try
+            ' A text set that the worker queued before the abort still waits for the UI thread,
+            ' so it runs here, before the summary.
+            Application.DoEvents()
             ' The text is cleared first so FinalizeLevel's summary is the only thing shown.
             SetControlPropertyValue(CurrentOperation, "Text", "")
             FinalizeLevel("Canceled by user", False)
