@@ -300,6 +300,8 @@ Public Class MainScreen
             Try
                 StartProcess.Abort()
             Catch ex As Exception
+                ' A suspended worker refuses the abort until it is resumed.
+                StartProcess.Resume()
                 StartProcess = Nothing
             End Try
             ' A text set that the worker queued before the abort still waits for the UI thread,
@@ -326,12 +328,15 @@ Public Class MainScreen
                             cmbExtensionsList.Text = "." & txtNewExtension.Text
                         Else
                             ExtensionList.Add("." & txtNewExtension.Text)
+                            ' Setting the data source again selects its first entry, so the
+                            ' filter is read before.
+                            Dim oOldFilter As String = cmbExtensionsList.Text
                             ' The data source is cleared and set again so the combo box shows the
                             ' item just added to the same list.
                             cmbExtensionsList.DataSource = Nothing
                             cmbExtensionsList.DataSource = ExtensionList
                             ' A "*.*" filter already shows the renamed files, so it is kept.
-                            If cmbExtensionsList.Text <> "*.*" Then cmbExtensionsList.Text = "." & txtNewExtension.Text
+                            If oOldFilter <> "*.*" Then cmbExtensionsList.Text = "." & txtNewExtension.Text
                         End If
                         FillFilesList(cmbExtensionsList.Text)
                     Else
@@ -535,7 +540,7 @@ Public Class MainScreen
 
                 TotalDealedDirectorriesCount += 1
                 FilesOperationsLevel(oSourceDirectoryPath, NewFolderPath, rdioCopyFilesTo.Checked)
-                DirectoryProgressBar.Value += 1
+                SetControlPropertyValue(DirectoryProgressBar, "Value", DirectoryProgressBar.Value + 1)
             Next
         Else
             Dim oCurrentDirectoryPath As String = DirectoriesTreeList.SelectedNode.FullPath.Remove(0, 1) + "\"
@@ -567,8 +572,8 @@ Public Class MainScreen
         ' example, 120 files with the counter at 0 gives "120", so width 3 and names 001 to 120.
         ' With a shared counter at 95 and 10 files it gives "105", also width 3.
         Dim oNumberLenght As Byte = CByte((oFilesList.Count + FileNameCounter).ToString().Length)
-        FilesProgressBar.Maximum = oFilesList.Count
-        FilesProgressBar.Value = 0
+        SetControlPropertyValue(FilesProgressBar, "Maximum", oFilesList.Count)
+        SetControlPropertyValue(FilesProgressBar, "Value", 0)
         For i As Long = 0 To oFilesList.Count - 1
             ' Files-tab items are list items read through late binding. Directories-tab items are
             ' FileInfo objects. In both cases the result is joined to currentDirectoryPath, so it
@@ -602,21 +607,21 @@ Public Class MainScreen
                 If CopyMode Then
                     If File.Exists(oNewFilePath) AndAlso chkOverExisitingFiles.Checked = False Then
                         WeHaveExceptions = True
-                        FilesProgressBar.Value += 1
+                        SetControlPropertyValue(FilesProgressBar, "Value", FilesProgressBar.Value + 1)
                         Continue For
                     End If
                     ' Overwrite is passed as True because the existence check above has already
                     ' decided whether overwriting is allowed.
                     File.Copy(currentDirectoryPath + oOldFileName, oNewFilePath, True)
                 Else
-                    ' In place, a file is moved only when its name can change. With Don't Rename
-                    ' and no extension change, only the attributes below are applied. A target
-                    ' that already exists, including one equal to the old name, is skipped and
-                    ' flagged rather than overwritten.
-                    If rdioDontRename.Checked = False OrElse chkChangeFileExtension.Checked Then
+                    ' In place, a file is moved only when its name or folder can change. With
+                    ' Don't Rename, no extension change and the same folder, only the attributes
+                    ' below are applied. A target that already exists, including one equal to the
+                    ' old name, is skipped and flagged rather than overwritten.
+                    If rdioDontRename.Checked = False OrElse chkChangeFileExtension.Checked OrElse newDirectoryPath <> currentDirectoryPath Then
                         If File.Exists(oNewFilePath) Then
                             WeHaveExceptions = True
-                            FilesProgressBar.Value += 1
+                            SetControlPropertyValue(FilesProgressBar, "Value", FilesProgressBar.Value + 1)
                             Continue For
                         End If
                         File.Move(currentDirectoryPath + oOldFileName, oNewFilePath)
@@ -650,7 +655,7 @@ Public Class MainScreen
                 ' outer loop goes on with the next folder.
                 If oAnswer = DialogResult.Cancel Then Exit For
             End Try
-            FilesProgressBar.Value += 1
+            SetControlPropertyValue(FilesProgressBar, "Value", FilesProgressBar.Value + 1)
         Next
 
     End Sub

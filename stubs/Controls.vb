@@ -140,8 +140,7 @@ Namespace EntrySet.Controls
     ''' <summary>
     ''' The worker thread shows the bar before it has a window. Showing it there would make its
     ''' window on the worker thread, and a later Invoke on the bar would wait for that thread
-    ''' forever. A Value or Maximum set there would repaint the bar while its own thread paints
-    ''' too. So those calls are passed on to the bar's own thread.
+    ''' forever, so the call is passed on to the bar's own thread.
     ''' </summary>
     Public Class SystemProgressBar
         Inherits ProgressBar
@@ -153,36 +152,13 @@ Namespace EntrySet.Controls
         End Sub
 
         Protected Overrides Sub SetVisibleCore(ByVal value As Boolean)
-            If Not PassedToOwnThread(New Action(Of Boolean)(AddressOf SetVisibleCore), value) Then MyBase.SetVisibleCore(value)
+            If Threading.Thread.CurrentThread Is oOwnThread Then
+                MyBase.SetVisibleCore(value)
+            Else
+                Dim oHost As Control = If(IsHandleCreated, Me, Parent)
+                oHost.Invoke(New Action(Of Boolean)(AddressOf SetVisibleCore), value)
+            End If
         End Sub
-
-        Public Shadows Property Value As Integer
-            Get
-                Return MyBase.Value
-            End Get
-            Set(ByVal value As Integer)
-                If Not PassedToOwnThread(New Action(Of Integer)(Sub(v) Me.Value = v), value) Then MyBase.Value = value
-            End Set
-        End Property
-
-        Public Shadows Property Maximum As Integer
-            Get
-                Return MyBase.Maximum
-            End Get
-            Set(ByVal value As Integer)
-                If Not PassedToOwnThread(New Action(Of Integer)(Sub(v) Me.Maximum = v), value) Then MyBase.Maximum = value
-            End Set
-        End Property
-
-        ''' <summary>
-        ''' From another thread, runs the call on the bar's own thread and returns True.
-        ''' </summary>
-        Private Function PassedToOwnThread(ByVal oCall As [Delegate], ByVal value As Object) As Boolean
-            If Threading.Thread.CurrentThread Is oOwnThread Then Return False
-            Dim oHost As Control = If(IsHandleCreated, Me, Parent)
-            oHost.Invoke(oCall, value)
-            Return True
-        End Function
     End Class
 
     Public Class TabPage

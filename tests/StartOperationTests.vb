@@ -138,7 +138,12 @@ Public Class StartOperationTests
     Sub TheDirectoriesTabNumbersTheFilesOfEachSubfolder()
         Dim folder As String = Container()
         Using screen As MainScreen = DirectoriesScreen(folder)
+            Dim paintedOnTheWorker As Boolean = False
+            For Each bar As Control In {screen.DirectoryProgressBar, screen.FilesProgressBar}
+                AddHandler bar.Invalidated, Sub() If bar.InvokeRequired Then paintedOnTheWorker = True
+            Next
             StartAndWait(screen)
+            Assert.False(paintedOnTheWorker)
             Assert.Contains("Total changed files: 3 Files, in 2 Directory.", screen.CurrentOperation.Text)
             Assert.Equal({"1.txt"}, FilesIn(Path.Combine(folder, "docs")))
             Assert.Equal({"1.jpg", "2.jpg"}, FilesIn(Path.Combine(folder, "pics")))
@@ -157,6 +162,12 @@ Public Class StartOperationTests
             Assert.Equal({"2.jpg", "3.jpg"}, FilesIn(Path.Combine(folder, "2")))
             screen.btnCancel.PerformClick()
             Assert.Equal({"1", "2"}, Children(screen.DirectoriesList.SelectedNode))
+            Directory.CreateDirectory(Path.Combine(folder, "0"))
+            File.WriteAllText(Path.Combine(folder, "0", "z.txt"), "z")
+            screen.rdioDontRename.Checked = True
+            StartAndWait(screen, DialogResult.OK)
+            Assert.Empty(FilesIn(Path.Combine(folder, "0")))
+            Assert.Equal({"1.txt", "2.jpg", "3.jpg", "z.txt"}, FilesIn(Path.Combine(folder, "3")))
         End Using
     End Sub
 
