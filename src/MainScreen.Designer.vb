@@ -32,7 +32,7 @@ Partial Class MainScreen
         Dim CheckBoxStyle1 As PureComponents.EntrySet.Lists.CheckBoxStyle = New PureComponents.EntrySet.Lists.CheckBoxStyle
         Dim ExpandBoxStyle1 As PureComponents.EntrySet.Lists.ExpandBoxStyle = New PureComponents.EntrySet.Lists.ExpandBoxStyle
         Dim NodeTooltipStyle1 As PureComponents.EntrySet.Lists.NodeTooltipStyle = New PureComponents.EntrySet.Lists.NodeTooltipStyle
-        Dim ComponentResourceManager As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainScreen))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainScreen))
         Dim ContainerPanelStyle1 As PureComponents.EntrySet.Controls.ContainerPanelStyle = New PureComponents.EntrySet.Controls.ContainerPanelStyle
         Dim ContainerPanelStyle2 As PureComponents.EntrySet.Controls.ContainerPanelStyle = New PureComponents.EntrySet.Controls.ContainerPanelStyle
         Dim ContainerPanelStyle3 As PureComponents.EntrySet.Controls.ContainerPanelStyle = New PureComponents.EntrySet.Controls.ContainerPanelStyle
@@ -354,7 +354,7 @@ Partial Class MainScreen
         Me.ribbonForm1.Controls.Add(Me.ribbonScrollablePanel1)
         Me.ribbonForm1.Cursor = System.Windows.Forms.Cursors.Default
         Me.ribbonForm1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ribbonForm1.Icon = CType(ComponentResourceManager.GetObject("ribbonForm1.Icon"), System.Drawing.Image)
+        Me.ribbonForm1.Icon = CType(resources.GetObject("ribbonForm1.Icon"), System.Drawing.Image)
         Me.ribbonForm1.Location = New System.Drawing.Point(0, 0)
         Me.ribbonForm1.Name = "ribbonForm1"
         Me.ribbonForm1.ShowButtonBar = False
@@ -1364,7 +1364,7 @@ Partial Class MainScreen
         Me.ClientSize = New System.Drawing.Size(904, 662)
         Me.Controls.Add(Me.ribbonForm1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
-        Me.Icon = CType(ComponentResourceManager.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
         Me.Name = "MainScreen"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
