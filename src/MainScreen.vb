@@ -320,8 +320,7 @@ Public Class MainScreen
                     FillDirectoriesList(DirectoriesList.SelectedNode)
                 Else
                     If txtNewExtension.Enabled AndAlso TotalDealedFilesCount > 0 Then
-                        Dim ExtensionList As New ArrayList
-                        ExtensionList = CType(cmbExtensionsList.DataSource, ArrayList)
+                        Dim ExtensionList As ArrayList = CType(cmbExtensionsList.DataSource, ArrayList)
                         ' txtNewExtension holds the extension without a dot, so the dot is added
                         ' to match the filter entries.
                         If ExtensionList.Contains("." & txtNewExtension.Text) Then
@@ -578,7 +577,7 @@ Public Class MainScreen
             ' Files-tab items are list items read through late binding. Directories-tab items are
             ' FileInfo objects. In both cases the result is joined to currentDirectoryPath, so it
             ' must be a bare file name.
-            If Tabs.SelectedIndex = 0 Then oOldFileName = CStr(CObj(oFilesList(CInt(i))).Text) Else oOldFileName = oFilesList(CInt(i)).Name
+            If Tabs.SelectedIndex = 0 Then oOldFileName = CStr(oFilesList(CInt(i)).Text) Else oOldFileName = oFilesList(CInt(i)).Name
             SetControlPropertyValue(CurrentOperation, "Text", "Working On: " + currentDirectoryPath + oOldFileName)
             SetControlPropertyValue(CurrentOperation, "Refresh", True)
             oNewFileName = oOldFileName
