@@ -233,7 +233,7 @@ Public Class MainScreen
         txtTextAfterNumber.Focus()
     End Sub
 
-    Private Sub chkChangeFileExtension_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkChangeFileExtension.CheckedChanged
+    Private Sub chkChangeFileExtension_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkChangeFileExtension.CheckedChanged
         txtNewExtension.Enabled = chkChangeFileExtension.Checked
         txtNewExtension.Focus()
     End Sub
